@@ -1923,6 +1923,9 @@ Public Class clPoliza
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub UploadFileCompletedEventHandler(ByVal sender As Object, ByVal e As UploadFileCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for the asynchronous UploadFile call. The constructor is Friend, so only
 ''' code in this assembly can create one. The results array holds the call's return values, with
@@ -1958,6 +1961,9 @@ Public Class UploadFileCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub consultar_AseguradosCompletedEventHandler(ByVal sender As Object, ByVal e As consultar_AseguradosCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for consultar_Asegurados. It follows the same rules as
 ''' UploadFileCompletedEventArgs: check Error and Cancelled first, and the return value is in
@@ -1988,6 +1994,9 @@ Public Class consultar_AseguradosCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub consultar_solicitudesCompletedEventHandler(ByVal sender As Object, ByVal e As consultar_solicitudesCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for consultar_solicitudes. It follows the same rules as the other completion
 ''' classes: check Error and Cancelled first, and read the return value from slot 0.
@@ -2013,6 +2022,365 @@ Public Class consultar_solicitudesCompletedEventArgs
             ' The result may be Nothing or an empty array. Each element's detmedicamento array
             ' may also be Nothing on its own.
             Return CType(Me.results(0),clConsultaSolicitud())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Ingresar_SolicitudesCompletedEventHandler(ByVal sender As Object, ByVal e As Ingresar_SolicitudesCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Ingresar_Solicitudes. Check Error and Cancelled first; the return value is in slot 0
+''' and the relative number the service sends back for Nro_pariente in slot 1.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Ingresar_SolicitudesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clsolicitud()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clsolicitud())
+        End Get
+    End Property
+    
+    Public ReadOnly Property Nro_pariente() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),String)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Consultar_DiagnosticosCompletedEventHandler(ByVal sender As Object, ByVal e As Consultar_DiagnosticosCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Consultar_Diagnosticos. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Consultar_DiagnosticosCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clDiagnosticos()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clDiagnosticos())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Consultar_MedicosCompletedEventHandler(ByVal sender As Object, ByVal e As Consultar_MedicosCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Consultar_Medicos. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Consultar_MedicosCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clMedicos()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clMedicos())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub creaReclamoCompletedEventHandler(ByVal sender As Object, ByVal e As creaReclamoCompletedEventArgs)
+
+''' <summary>
+''' Completion data for creaReclamo. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class creaReclamoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clReclamos()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clReclamos())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub consultar_reembolsoCompletedEventHandler(ByVal sender As Object, ByVal e As consultar_reembolsoCompletedEventArgs)
+
+''' <summary>
+''' Completion data for consultar_reembolso. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class consultar_reembolsoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clConsultaReembolso()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clConsultaReembolso())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Anular_reclamoCompletedEventHandler(ByVal sender As Object, ByVal e As Anular_reclamoCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Anular_reclamo. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Anular_reclamoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clanulacion()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clanulacion())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Anular_solicitudCompletedEventHandler(ByVal sender As Object, ByVal e As Anular_solicitudCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Anular_solicitud. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Anular_solicitudCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clanulacion()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clanulacion())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub consultar_detalle_medicamentos_pendienteCompletedEventHandler(ByVal sender As Object, ByVal e As consultar_detalle_medicamentos_pendienteCompletedEventArgs)
+
+''' <summary>
+''' Completion data for consultar_detalle_medicamentos_pendiente. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class consultar_detalle_medicamentos_pendienteCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clDetMecamentos()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clDetMecamentos())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub consultar_detalle_solicitudes_pendienteCompletedEventHandler(ByVal sender As Object, ByVal e As consultar_detalle_solicitudes_pendienteCompletedEventArgs)
+
+''' <summary>
+''' Completion data for consultar_detalle_solicitudes_pendiente. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class consultar_detalle_solicitudes_pendienteCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clSolicitudDet()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clSolicitudDet())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Ingresar_medicamentosCompletedEventHandler(ByVal sender As Object, ByVal e As Ingresar_medicamentosCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Ingresar_medicamentos. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Ingresar_medicamentosCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clIngresoMedicamento()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clIngresoMedicamento())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Actulizar_factura_reclamoCompletedEventHandler(ByVal sender As Object, ByVal e As Actulizar_factura_reclamoCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Actulizar_factura_reclamo. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Actulizar_factura_reclamoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clanulacion()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clanulacion())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub consultar_vehiculos_RMCompletedEventHandler(ByVal sender As Object, ByVal e As consultar_vehiculos_RMCompletedEventArgs)
+
+''' <summary>
+''' Completion data for consultar_vehiculos_RM. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class consultar_vehiculos_RMCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clconsultaRM()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clconsultaRM())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+Public Delegate Sub Ingresar_enc_fiscalCompletedEventHandler(ByVal sender As Object, ByVal e As Ingresar_enc_fiscalCompletedEventArgs)
+
+''' <summary>
+''' Completion data for Ingresar_enc_fiscal. Check Error and Cancelled first; the return value is in slot 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Ingresar_enc_fiscalCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As clIngresoCAI()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),clIngresoCAI())
         End Get
     End Property
 End Class
