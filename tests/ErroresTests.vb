@@ -57,4 +57,16 @@ Public Class ErroresTests
         Assert.IsAssignableFrom(Of SoapException)(evento.Error)
         Assert.Throws(Of TargetInvocationException)(Function() evento.Result)
     End Function
+    
+    <Fact>
+    Public Async Function CancelledAsyncCallsCompleteCancelledAndTheServerGoesOn() As Task
+        AddHandler proxy.consultar_AseguradosCompleted, Sub(sender, e) CType(e.UserState, TaskCompletionSource(Of Boolean)).SetResult(e.Cancelled)
+        For vez = 1 To 100
+            Dim fin As New TaskCompletionSource(Of Boolean)()
+            proxy.consultar_AseguradosAsync("02", "2001", "1", "1", fin)
+            proxy.CancelAsync(fin)
+            Assert.True(Await Esperar(fin))
+        Next
+        Assert.Equal("Elena Castillo", proxy.consultar_Asegurados("02", "2001", "1", "1")(0).asegurado.Single().Nombre_asegurado)
+    End Function
 End Class

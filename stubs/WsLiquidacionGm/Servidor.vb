@@ -59,8 +59,13 @@ Public Class Servidor
             contexto.Response.StatusCode = 500
         End Try
         contexto.Response.ContentType = "text/xml; charset=utf-8"
-        contexto.Response.OutputStream.Write(respuesta, 0, respuesta.Length)
-        contexto.Response.Close()
+        Try
+            contexto.Response.OutputStream.Write(respuesta, 0, respuesta.Length)
+            contexto.Response.Close()
+        Catch ex As Exception
+            ' The caller has gone (a cancelled call): only this request ends.
+            contexto.Response.Abort()
+        End Try
     End Sub
     
     ''' <summary>
