@@ -14,6 +14,12 @@ Public Class Servidor
     
     Private ReadOnly servicio As New Servicio(Datos.Cargar())
     
+    ''' <summary>
+    ''' One serializer per operation, built on its first answer: a serializer with a root override is
+    ''' not cached by XmlSerializer itself. Requests are answered on one thread, so no lock is needed.
+    ''' </summary>
+    Private ReadOnly serializadores As New Dictionary(Of String, XmlSerializer)
+    
     Public Sub New(ByVal puerto As Integer)
         oyente.Prefixes.Add("http://localhost:" & puerto & "/")
         oyente.Start()
@@ -92,7 +98,11 @@ Public Class Servidor
         Dim resultado = metodo.Invoke(servicio, argumentos)
         Return Envolver(Sub(w)
                             w.WriteStartElement(operacion.LocalName & "Response", Ns)
-                            Dim serializador As New XmlSerializer(resultado.GetType(), New XmlRootAttribute(operacion.LocalName & "Result") With {.Namespace = Ns})
+                            Dim serializador As XmlSerializer = Nothing
+                            If Not serializadores.TryGetValue(operacion.LocalName, serializador) Then
+                                serializador = New XmlSerializer(resultado.GetType(), New XmlRootAttribute(operacion.LocalName & "Result") With {.Namespace = Ns})
+                                serializadores.Add(operacion.LocalName, serializador)
+                            End If
                             serializador.Serialize(w, resultado)
                             For i = 0 To parametros.Length - 1
                                 If parametros(i).ParameterType.IsByRef Then w.WriteElementString(parametros(i).Name, Ns, CStr(argumentos(i)))
