@@ -47,11 +47,12 @@ Public Class ReclamosTests
     End Sub
     
     <Fact>
-    Public Sub AnularReclamoCancelsAnOpenClaimOnlyOnce()
+    Public Sub AnularReclamoCancelsAnOpenClaimOnlyOnceAndGivesBackItsDeductible()
         Dim numero = NuevoReclamo("100").pNroStro
         Assert.Equal("0", proxy.Anular_reclamo(numero)(0).cod_error)
         Assert.Equal("1", proxy.Anular_reclamo(numero)(0).cod_error)
         Assert.Equal("1", proxy.Anular_reclamo("77")(0).cod_error)
+        Assert.Equal("500.00", proxy.consultar_Asegurados("01", "1001", "1", "0")(0).asegurado.Single().saldo_deducible)
     End Sub
     
     <Fact>

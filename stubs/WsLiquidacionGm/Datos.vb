@@ -36,4 +36,11 @@ Public Class Reclamo
     Public Numero, Factura As String
     
     Public Anulado As Boolean
+    
+    Public Asegurado As clAsegurados
+    
+    ''' <summary>
+    ''' What the claim took off the insured's saldo_deducible, given back when it is cancelled.
+    ''' </summary>
+    Public Cobrado As Decimal
 End Class

@@ -137,7 +137,8 @@ Public Class Servicio
         Dim asegurado = BuscarAsegurado(pCodSuc, pNroPol, pNroASeg, pNroPariente)
         Dim reclamo = Figuras(Of clReclamos)(asegurado, pMonto)
         If reclamo.cod_error <> "0" Then Return {reclamo}
-        reclamos.Add(New Reclamo With {.Numero = CStr(reclamos.Count + 1)})
+        reclamos.Add(New Reclamo With {.Numero = CStr(reclamos.Count + 1), .Asegurado = asegurado,
+            .Cobrado = Decimal.Parse(asegurado.saldo_deducible, CultureInfo.InvariantCulture) - Decimal.Parse(reclamo.pDedCubierto, CultureInfo.InvariantCulture)})
         reclamo.pNroStro = reclamos.Last().Numero
         asegurado.saldo_deducible = reclamo.pDedCubierto
         Return {reclamo}
@@ -147,6 +148,7 @@ Public Class Servicio
         Dim abierto = ReclamoAbierto(nro_reclamo)
         If abierto Is Nothing Then Return {Fila(Of clanulacion)("1", "Reclamo no existe o ya anulado")}
         abierto.Anulado = True
+        abierto.Asegurado.saldo_deducible = Cifra(Decimal.Parse(abierto.Asegurado.saldo_deducible, CultureInfo.InvariantCulture) + abierto.Cobrado)
         Return {Fila(Of clanulacion)("0", "Reclamo anulado")}
     End Function
     
